@@ -33,7 +33,7 @@ Module Program
         Catch ex As Exception
             Dim causa As Exception = If(TypeOf ex Is TargetInvocationException AndAlso ex.InnerException IsNot Nothing, ex.InnerException, ex)
             estado = 500
-            respuesta = "<soap:Fault><faultcode>soap:Server</faultcode><faultstring>" & Security.SecurityElement.Escape(causa.Message) & "</faultstring></soap:Fault>"
+            respuesta = "<soap:Fault><faultcode>soap:Server</faultcode><faultstring>" & Security.SecurityElement.Escape(causa.Message) & "</faultstring><detail /></soap:Fault>"
         End Try
         Dim cuerpo() As Byte = Text.Encoding.UTF8.GetBytes("<?xml version=""1.0"" encoding=""utf-8""?><soap:Envelope xmlns:soap=""" & SoapNs & """><soap:Body>" & respuesta & "</soap:Body></soap:Envelope>")
         Try
