@@ -78,6 +78,7 @@ Public Class NegocioTests
         Dim estados As DataTable = ws.GetStatusPedidos("001", "R08", "P-100,P-200", Nothing).Tables("Pedidos")
         Assert.Equal("Sincronizado", estados.Rows(0)("ESTADO"))
         Assert.Equal("Pendiente", estados.Rows(1)("ESTADO"))
+        Assert.StartsWith("ERROR: ", ws.ABRIR_LIQUIDACIONES2("Data Source=" & Path.Combine(servicio.Carpeta, "no", "pc.db")))
         Assert.Equal("OK: 1 liquidaciones abiertas: 001/R08 LIQ-9: P-100,P-101", ws.ABRIR_LIQUIDACIONES2(cn))
         Assert.Equal("OK: 0 liquidaciones abiertas", ws.ABRIR_LIQUIDACIONES2(cn))
     End Sub

@@ -3,8 +3,6 @@
 ' documents (jobs 4 to 9). The business logic, the bank and the tax authority behind them are not
 ' rebuilt: every output is computed from the request, and each call keeps in memory what the later
 ' calls of its family read. The licence check always refuses.
-Imports Newtonsoft.Json
-
 Partial Public Class Operaciones
 
     Private Shared ReadOnly estado As New Object()
@@ -160,8 +158,13 @@ Partial Public Class Operaciones
         Return datos
     End Function
 
-    ''' <summary>Opens the synchronized settlements: lists them and takes them off the synchronized ones.</summary>
+    ''' <summary>Opens the synchronized settlements on the PC's database: lists them and takes them off the synchronized ones.</summary>
     Public Function ABRIR_LIQUIDACIONES2(ByVal ConexionBD_PC As String) As String
+        Try
+            Abrir(ConexionBD_PC).Dispose()
+        Catch ex As Exception
+            Return "ERROR: " & ex.Message
+        End Try
         SyncLock estado
             Dim abiertas As String = String.Join("; ", liquidaciones.Select(Function(l) l.Key.Replace("|", "/") & " " & l.Value))
             Dim cuantas As Integer = liquidaciones.Count
