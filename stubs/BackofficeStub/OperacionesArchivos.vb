@@ -44,7 +44,7 @@ Partial Public Class Operaciones
     End Function
 
     Public Function GetPathURL_IIS(ByVal clave As String) As String
-        If clave <> ConfigurationManager.AppSettings("Clave") Then Throw New UnauthorizedAccessException("Clave incorrecta")
+        If Not ClaveValida(clave) Then Throw New UnauthorizedAccessException("Clave incorrecta")
         Return Ruta("")
     End Function
 

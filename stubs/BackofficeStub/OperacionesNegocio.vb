@@ -128,7 +128,7 @@ Partial Public Class Operaciones
     End Function
 
     Public Function EjecutarConectorClienteManual(ByVal COD_CIA As String, ByVal RUTA As String, ByVal Opcion_Tipo As String, ByVal Clave As String) As String
-        If Clave <> ConfigurationManager.AppSettings("Clave") Then Return "ERROR: clave incorrecta"
+        If Not ClaveValida(Clave) Then Return "ERROR: clave incorrecta"
         Return ConectorCliente(Nothing, COD_CIA, RUTA, Opcion_Tipo)
     End Function
 
@@ -176,7 +176,7 @@ Partial Public Class Operaciones
     ' Job 8: SINPE mobile payments; the bank is not rebuilt.
 
     Public Sub SinpeObtenerToken(ByVal Clave As String, ByVal Banco As String, ByVal Cliente As String, ByRef mensaje As String, ByRef Token As String)
-        If Clave <> ConfigurationManager.AppSettings("Clave") Then
+        If Not ClaveValida(Clave) Then
             mensaje = "ERROR: clave incorrecta"
             Return
         End If
@@ -219,7 +219,7 @@ Partial Public Class Operaciones
     Private Function Pagos_De(ByVal Clave As String, ByVal Banco As String, ByVal Cliente As String, ByVal token As String, ByVal COD_CIA As String, ByVal RUTA As String, ByRef mensaje As String) As List(Of String)
         Dim dueño As String = Banco & "|" & Cliente
         SyncLock estado
-            If Clave <> ConfigurationManager.AppSettings("Clave") Then
+            If Not ClaveValida(Clave) Then
                 mensaje = "ERROR: clave incorrecta"
             ElseIf token Is Nothing OrElse Not tokens.ContainsKey(token) OrElse tokens(token) <> dueño Then
                 mensaje = "ERROR: token desconocido"

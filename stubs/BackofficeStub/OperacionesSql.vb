@@ -37,7 +37,7 @@ Partial Public Class Operaciones
     End Function
 
     Public Function EjecutarQuery2(ByVal connection As String, ByVal query As String, ByVal Clave As String, ByRef RegAfectados As Integer) As String
-        If Clave <> ConfigurationManager.AppSettings("Clave") Then Return "ERROR: clave incorrecta"
+        If Not ClaveValida(Clave) Then Return "ERROR: clave incorrecta"
         Try
             Using cn As SqliteConnection = Abrir(connection)
                 RegAfectados = New SqliteCommand(query, cn).ExecuteNonQuery()
@@ -89,6 +89,11 @@ Partial Public Class Operaciones
         Catch ex As Exception
             Return "ERROR: " & ex.Message
         End Try
+    End Function
+
+    ''' <summary>Whether a Clave/clave matches the stand-in's key in App.config.</summary>
+    Private Function ClaveValida(ByVal clave As String) As Boolean
+        Return clave = ConfigurationManager.AppSettings("Clave")
     End Function
 
     Private Function Abrir(ByVal conexion As String) As SqliteConnection
