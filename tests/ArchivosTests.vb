@@ -43,8 +43,9 @@ Public Class ArchivosTests
     End Sub
 
     <Fact>
-    Public Sub AWrongKeyOrPasswordIsRefused()
+    Public Sub AWrongKeyPasswordOrAPathOutsideTheFolderIsRefused()
         Dim ws As Service = servicio.Cliente()
+        Assert.Contains("fuera de la carpeta", Assert.Throws(Of SoapException)(Function() ws.UploadFile(New Byte() {1}, "\Temp\pedidos.txt", "HH07")).Message)
         Assert.Contains("Clave incorrecta", Assert.Throws(Of SoapException)(Function() ws.GetPathURL_IIS("otra")).Message)
         Assert.Contains("Contraseña incorrecta", Assert.Throws(Of SoapException)(Function() ws.UploadFileApp(New Byte() {1}, "x.zip", "otra", False)).Message)
         Assert.DoesNotContain("x.zip", ws.GetFileList().Rows.Cast(Of DataRow)().Select(Function(f) CStr(f("Nombre"))))

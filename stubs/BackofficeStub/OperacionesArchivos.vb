@@ -1,6 +1,7 @@
 ' Part of the STAND-IN for the back-office service: the server's files and the application
 ' upgrade (jobs 10 and 11), kept for real in the data folder of App.config. Paths are relative to
-' that folder; a wrong key or upload password is refused with a fault.
+' that folder; a path or zip entry leading outside it, a wrong key or upload password is refused
+' with a fault.
 Imports System.IO.Compression
 
 Partial Public Class Operaciones
@@ -56,7 +57,7 @@ Partial Public Class Operaciones
         Dim archivos As Integer = 0
         Using zip As ZipArchive = ZipFile.OpenRead(destino)
             For Each entrada As ZipArchiveEntry In zip.Entries.Where(Function(e) e.Name <> "")
-                Dim archivo As String = Path.Combine(Path.GetDirectoryName(destino), entrada.FullName)
+                Dim archivo As String = Ruta(Path.Combine(Path.GetDirectoryName(destino), entrada.FullName))
                 Directory.CreateDirectory(Path.GetDirectoryName(archivo))
                 entrada.ExtractToFile(archivo, True)
                 archivos += 1
@@ -71,9 +72,12 @@ Partial Public Class Operaciones
         Return paqueteApp
     End Function
 
-    ''' <summary>The full path of a path relative to the data folder; handheld paths may use backslashes.</summary>
+    ''' <summary>The full path of a path relative to the data folder, refused when it leads outside it; handheld paths may use backslashes.</summary>
     Private Function Ruta(ByVal relativa As String) As String
-        Return Path.GetFullPath(Path.Combine(ConfigurationManager.AppSettings("CarpetaDatos"), relativa.Replace("\"c, Path.DirectorySeparatorChar)))
+        Dim carpeta As String = Path.GetFullPath(ConfigurationManager.AppSettings("CarpetaDatos"))
+        Dim completa As String = Path.GetFullPath(Path.Combine(carpeta, relativa.Replace("\"c, Path.DirectorySeparatorChar)))
+        If Not (completa & Path.DirectorySeparatorChar).StartsWith(carpeta.TrimEnd(Path.DirectorySeparatorChar) & Path.DirectorySeparatorChar, StringComparison.Ordinal) Then Throw New UnauthorizedAccessException("Ruta fuera de la carpeta de datos: " & relativa)
+        Return completa
     End Function
 
     Private Function Guardar(ByVal contenido() As Byte, ByVal relativa As String) As String
