@@ -75,9 +75,10 @@ Public Class NegocioTests
     <Fact>
     Public Sub ASynchronizedSettlementMarksItsOrdersAndOpens()
         ws.SincronizarLiquidacion2("001", "R08", "CIERRE", "LIQ-9: P-100,P-101")
-        Dim estados As DataTable = ws.GetStatusPedidos("001", "R08", "P-100,P-200", Nothing).Tables("Pedidos")
+        Dim estados As DataTable = ws.GetStatusPedidos("001", "R08", "P-100,P-200,P-10", Nothing).Tables("Pedidos")
         Assert.Equal("Sincronizado", estados.Rows(0)("ESTADO"))
         Assert.Equal("Pendiente", estados.Rows(1)("ESTADO"))
+        Assert.Equal("Pendiente", estados.Rows(2)("ESTADO"))
         Assert.StartsWith("ERROR: ", ws.ABRIR_LIQUIDACIONES2("Data Source=" & Path.Combine(servicio.Carpeta, "no", "pc.db")))
         Assert.Equal("OK: 1 liquidaciones abiertas: 001/R08 LIQ-9: P-100,P-101", ws.ABRIR_LIQUIDACIONES2(cn))
         Assert.Equal("OK: 0 liquidaciones abiertas", ws.ABRIR_LIQUIDACIONES2(cn))
@@ -89,6 +90,7 @@ Public Class NegocioTests
         ws.SinpeObtenerToken(StandIn.Clave, "BANCO1", "CLI1", mensaje, token)
         Assert.Equal(32, token.Length)
         Dim pago As String = "{""Cedula"":""101110111"",""Monto"":2500}"
+        ws.SinpeVincularPago(StandIn.Clave, "BANCO1", "CLI1", token, "{""Cedula"":""3101110111"",""Monto"":900}", "001", "R09", "HH09", mensaje)
         ws.SinpeVincularPago(StandIn.Clave, "BANCO1", "CLI1", token, pago, "001", "R09", "HH09", mensaje)
         Assert.Equal("OK: pago vinculado a 001/R09 por HH09", mensaje)
         ws.SinpeConsultarPago(StandIn.Clave, "BANCO1", "CLI1", token, "101110111", "001", "R09", "HH09", mensaje, sinpes)

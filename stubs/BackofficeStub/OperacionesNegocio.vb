@@ -141,7 +141,7 @@ Partial Public Class Operaciones
         Return "OK: liquidación de " & COD_CIA & "/" & RUTA & " sincronizada (" & Opcion_Tipo & ")"
     End Function
 
-    ''' <summary>An order listed in the settlement synchronized for the route is Sincronizado, any other Pendiente.</summary>
+    ''' <summary>An order listed in the settlement synchronized for the route (a whole item of it) is Sincronizado, any other Pendiente.</summary>
     Public Function GetStatusPedidos(ByVal COD_CIA As String, ByVal RUTA As String, ByVal ListaPedidos As String, ByVal mensaje As String) As DataSet
         Dim liquidacion As String = ""
         SyncLock estado
@@ -151,7 +151,7 @@ Partial Public Class Operaciones
         tabla.Columns.Add("PEDIDO")
         tabla.Columns.Add("ESTADO")
         For Each pedido As String In ListaPedidos.Split(","c).Select(Function(p) p.Trim())
-            tabla.Rows.Add(pedido, If(liquidacion IsNot Nothing AndAlso liquidacion.Contains(pedido), "Sincronizado", "Pendiente"))
+            tabla.Rows.Add(pedido, If(liquidacion IsNot Nothing AndAlso liquidacion.Split({","c, ":"c, " "c}, StringSplitOptions.RemoveEmptyEntries).Contains(pedido), "Sincronizado", "Pendiente"))
         Next
         Dim datos As New DataSet("StatusPedidos")
         datos.Tables.Add(tabla)
@@ -193,7 +193,7 @@ Partial Public Class Operaciones
         Dim vinculados As List(Of String) = Pagos_De(Clave, Banco, Cliente, token, COD_CIA, RUTA, mensaje)
         If vinculados Is Nothing Then Return
         SyncLock estado
-            Sinpes = "[" & String.Join(",", vinculados.Where(Function(p) p.Contains(If(CEDULA, "")))) & "]"
+            Sinpes = "[" & String.Join(",", vinculados.Where(Function(p) Text.RegularExpressions.Regex.IsMatch(p, "(?<!\w)" & Text.RegularExpressions.Regex.Escape(If(CEDULA, "")) & "(?!\w)"))) & "]"
         End SyncLock
         mensaje = "OK: pagos de " & CEDULA & " en " & COD_CIA & "/" & RUTA
     End Sub
