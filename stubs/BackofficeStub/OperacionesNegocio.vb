@@ -147,11 +147,12 @@ Partial Public Class Operaciones
         SyncLock estado
             liquidaciones.TryGetValue(COD_CIA & "|" & RUTA, liquidacion)
         End SyncLock
+        Dim listados() As String = If(liquidacion, "").Split({","c, ":"c, " "c}, StringSplitOptions.RemoveEmptyEntries)
         Dim tabla As New DataTable("Pedidos")
         tabla.Columns.Add("PEDIDO")
         tabla.Columns.Add("ESTADO")
         For Each pedido As String In ListaPedidos.Split(","c).Select(Function(p) p.Trim())
-            tabla.Rows.Add(pedido, If(liquidacion IsNot Nothing AndAlso liquidacion.Split({","c, ":"c, " "c}, StringSplitOptions.RemoveEmptyEntries).Contains(pedido), "Sincronizado", "Pendiente"))
+            tabla.Rows.Add(pedido, If(listados.Contains(pedido), "Sincronizado", "Pendiente"))
         Next
         Dim datos As New DataSet("StatusPedidos")
         datos.Tables.Add(tabla)
