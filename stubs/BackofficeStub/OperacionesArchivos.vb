@@ -72,7 +72,7 @@ Partial Public Class Operaciones
         Return paqueteApp
     End Function
 
-    ''' <summary>The full path of a path relative to the data folder, refused when it leads outside it; handheld paths may use backslashes.</summary>
+    ''' <summary>The full path of a path relative to the data folder (or already inside it), refused when it leads outside it; handheld paths may use backslashes.</summary>
     Private Function Ruta(ByVal relativa As String) As String
         Dim carpeta As String = Path.GetFullPath(ConfigurationManager.AppSettings("CarpetaDatos"))
         Dim completa As String = Path.GetFullPath(Path.Combine(carpeta, relativa.Replace("\"c, Path.DirectorySeparatorChar)))
