@@ -1,7 +1,7 @@
 Imports System.IO.Compression
 Imports System.Web.Services.Protocols
 
-''' <summary>Jobs 10 and 11: the server's files and the application upgrade, through Service.</summary>
+''' <summary>The server's files and the application upgrade, through Service.</summary>
 <Collection("Stand-in")>
 Public Class ArchivosTests
 

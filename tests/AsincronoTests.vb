@@ -1,6 +1,6 @@
 Imports System.Threading
 
-''' <summary>Job 12: the XxxAsync forms raise XxxCompleted with the outputs, the error or the cancellation.</summary>
+''' <summary>The XxxAsync forms raise XxxCompleted with the outputs, the error or the cancellation.</summary>
 <Collection("Stand-in")>
 Public Class AsincronoTests
 

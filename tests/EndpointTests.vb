@@ -1,5 +1,5 @@
 ''' <summary>
-''' Job 1: the endpoint comes from My.Settings, and the local-URL rule decides the default
+''' The endpoint comes from My.Settings, and the local-URL rule decides the default
 ''' credentials until they are set by hand.
 ''' </summary>
 Public Class EndpointTests

@@ -1,6 +1,7 @@
 ''' <summary>
-''' Jobs 4 to 9 through Service: each family of calls hands its state on, and the refusals they
-''' rest on (the licence, an unknown SINPE token, a handheld with nothing loaded).
+''' Handhelds, connector, settlements, SINPE and electronic documents through Service: each
+''' family of calls hands its state on, and the refusals they rest on (the licence, an unknown
+''' SINPE token, a handheld with nothing loaded).
 ''' </summary>
 <Collection("Stand-in")>
 Public Class NegocioTests

@@ -1,4 +1,4 @@
-''' <summary>Jobs 2 and 3: connection checks and remote SQL through Service, on SQLite.</summary>
+''' <summary>Connection checks and remote SQL through Service, on SQLite.</summary>
 <Collection("Stand-in")>
 Public Class SqlTests
 

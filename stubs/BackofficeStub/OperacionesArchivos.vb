@@ -1,5 +1,5 @@
 ' Part of the STAND-IN for the back-office service: the server's files and the application
-' upgrade (jobs 10 and 11), kept for real in the data folder of App.config. Paths are relative to
+' upgrade, kept for real in the data folder of App.config. Paths are relative to
 ' that folder; a path or zip entry leading outside it, a wrong key or upload password is refused
 ' with a fault.
 Imports System.IO.Compression

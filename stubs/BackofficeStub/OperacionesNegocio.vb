@@ -1,6 +1,6 @@
 ' Part of the STAND-IN for the back-office service: handheld load and unload, inventory recharge
 ' and data refresh, the client connector, settlements and orders, SINPE payments and electronic
-' documents (jobs 4 to 9). The business logic, the bank and the tax authority behind them are not
+' documents. The business logic, the bank and the tax authority behind them are not
 ' rebuilt: every output is computed from the request, and each call keeps in memory what the later
 ' calls of its family read. The licence check always refuses.
 Partial Public Class Operaciones
@@ -16,7 +16,7 @@ Partial Public Class Operaciones
     Private Shared ReadOnly pagos As New Dictionary(Of String, List(Of String))          ' Banco|Cliente|COD_CIA|RUTA -> linked payments
     Private Shared ReadOnly documentos As New Dictionary(Of String, String())            ' CodCia|Ruta|Tipo|Num -> answer
 
-    ' Job 4: handheld load and unload.
+    ' Handheld load and unload.
 
     Public Function _CARGA(ByVal connection As String, ByVal HHID As String, ByVal fsArchivo() As Byte, ByVal Rutas_Escogidas As String, ByVal prmUsaConectorCliente As Boolean) As String
         SyncLock estado
@@ -60,7 +60,7 @@ Partial Public Class Operaciones
         End SyncLock
     End Function
 
-    ' Job 5: inventory recharge and data refresh; each is pending until its _Ok.
+    ' Inventory recharge and data refresh; each is pending until its _Ok.
 
     Public Function _PC_HH_Recarga_Inv(ByVal connection As String, ByVal GlobalHHIDTmp As String, ByVal tmpUsaConectorCliente As Boolean, ByVal Rutas_Escogidas As String, ByRef QueryRecargasEncDet As String) As String
         QueryRecargasEncDet = Pendiente("Recarga", GlobalHHIDTmp, Rutas_Escogidas, tmpUsaConectorCliente)
@@ -107,7 +107,7 @@ Partial Public Class Operaciones
         Return "OK: " & tipo & " confirmada para " & HHID & ", rutas " & rutas
     End Function
 
-    ' Job 6: the client connector.
+    ' The client connector.
 
     Public Function ConectorCliente(ByVal connection As String, ByVal COD_CIA As String, ByVal RUTA As String, ByVal Opcion_Tipo As String) As String
         Return "OK: conector cliente " & Opcion_Tipo & " ejecutado para " & COD_CIA & "/" & RUTA
@@ -132,7 +132,7 @@ Partial Public Class Operaciones
         Return ConectorCliente(Nothing, COD_CIA, RUTA, Opcion_Tipo)
     End Function
 
-    ' Job 7: settlements and orders.
+    ' Settlements and orders.
 
     Public Function SincronizarLiquidacion2(ByVal COD_CIA As String, ByVal RUTA As String, ByVal Opcion_Tipo As String, ByVal LIQUIDACION As String) As String
         SyncLock estado
@@ -174,7 +174,7 @@ Partial Public Class Operaciones
         End SyncLock
     End Function
 
-    ' Job 8: SINPE mobile payments; the bank is not rebuilt.
+    ' SINPE mobile payments; the bank is not rebuilt.
 
     Public Sub SinpeObtenerToken(ByVal Clave As String, ByVal Banco As String, ByVal Cliente As String, ByRef mensaje As String, ByRef Token As String)
         If Not ClaveValida(Clave) Then
@@ -233,7 +233,7 @@ Partial Public Class Operaciones
         Return Nothing
     End Function
 
-    ' Job 9: electronic documents; the tax authority is not rebuilt.
+    ' Electronic documents; the tax authority is not rebuilt.
 
     Public Function DocumentoElectronicoFile(ByVal connection As String, ByRef fsArchivo() As Byte, ByVal HHID As String, ByVal CodCia As String, ByVal Ruta As String, ByVal TipoDocumento As String, ByVal NumDocumento As String, ByRef NumDocumentoElectronico As String, ByRef ClaveNumericaDocumento As String, ByRef CodigoRespuesta As String, ByRef DescripcionRespuesta As String, ByVal CLIENTE As String) As String
         Dim aceptado As Boolean = fsArchivo IsNot Nothing AndAlso fsArchivo.Length > 0

@@ -1,6 +1,6 @@
-' Part of the STAND-IN for the back-office service: the connection checks and remote SQL (jobs 2
-' and 3). Every connection string is an SQLite one, opened with Mono.Data.Sqlite, and the caller's
-' SQL runs as given. A failure comes back in the message output where the operation has one.
+' Part of the STAND-IN for the back-office service: the connection checks and remote SQL. Every
+' connection string is an SQLite one, opened with Mono.Data.Sqlite, and the caller's SQL runs as
+' given. A failure comes back in the message output where the operation has one.
 Partial Public Class Operaciones
 
     Public Function _TestURL() As String
