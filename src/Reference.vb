@@ -587,9 +587,9 @@ Public Class Service
         ' is sent with the request.
         Dim results() As Object = Me.Invoke("GetScalar", New Object() {StrConexion, query, mensaje})
         mensaje = CType(results(1),String)
-        ' The cast to Object converts nothing. The runtime type is whatever XML
-        ' deserialization produced from the reply, so callers must test it before converting.
-        Return CType(results(0),Object)
+        ' The runtime type is whatever XML deserialization produced from the reply, so
+        ' callers must test it before converting.
+        Return results(0)
     End Function
     
     '''<remarks/>
