@@ -27,12 +27,12 @@ Module Program
 
     Private Sub Atender(ByVal context As HttpListenerContext)
         Dim respuesta As String
-        Dim estado As Integer = 200
+        Dim estado As HttpStatusCode = HttpStatusCode.OK
         Try
             respuesta = Responder(context.Request.InputStream)
         Catch ex As Exception
             Dim causa As Exception = If(TypeOf ex Is TargetInvocationException AndAlso ex.InnerException IsNot Nothing, ex.InnerException, ex)
-            estado = 500
+            estado = HttpStatusCode.InternalServerError
             respuesta = "<soap:Fault><faultcode>soap:Server</faultcode><faultstring>" & Security.SecurityElement.Escape(causa.Message) & "</faultstring><detail /></soap:Fault>"
         End Try
         Dim cuerpo() As Byte = Text.Encoding.UTF8.GetBytes("<?xml version=""1.0"" encoding=""utf-8""?><soap:Envelope xmlns:soap=""" & SoapNs & """><soap:Body>" & respuesta & "</soap:Body></soap:Envelope>")
